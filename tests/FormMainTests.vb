@@ -1,5 +1,3 @@
-Imports sillywords
-
 ''' <summary>
 ''' Drives FormMain as the program shows it: Load scrambles the sample text, and the buttons,
 ''' radio buttons and menu items are clicked as a user would.
