@@ -1,7 +1,6 @@
 Public Class AboutSillyWords
 
     Private Sub AboutSillyWords_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Text = "About " & My.Application.Info.ProductName
         LabelProductName.Text = My.Application.Info.ProductName
         LabelVersion.Text = "Version " & My.Application.Info.Version.ToString
     End Sub

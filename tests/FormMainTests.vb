@@ -109,6 +109,7 @@ Public Class FormMainTests
         For Each pane In {form.TextBox1, form.TextBox2}
             pane.Font = big : pane.ForeColor = Color.Red : pane.BackColor = Color.Red
         Next
+        ' Set directly too, so that a binding that no longer writes back leaves Red behind.
         settings.leftFont = big : settings.rightFont = big
         settings.leftForeColor = Color.Red : settings.rightForeColor = Color.Red
         settings.leftBackColor = Color.Red : settings.rightBackColor = Color.Red
