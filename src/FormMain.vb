@@ -31,7 +31,7 @@ Public Class FormMain
         'it will not examine up to the end of the string (and also add unwanted characters)
         Dim inputtext As String = TextBox1.Text & " "
         ' Checked after truncation. Empty input returns here and leaves the right pane as it was.
-        ' Going on would give a one-byte array and a zero divisor in the progress calculation.
+        ' Going on would give a one-character array and a zero divisor in the progress calculation.
         If TextBox1.Text = "" Then
             'empty input text so don't bother with output
             StatusStrip1.Visible = False
@@ -50,8 +50,8 @@ Public Class FormMain
         Dim i As Integer
         Dim c As Char
 
-        'convert the input string into array of bytes
-        Dim encodedBytes() As Byte = Encoding.UTF8.GetBytes(inputtext)
+        'convert the input string into array of characters
+        Dim inputChars() As Char = inputtext.ToCharArray()
 
         'declare stringbuilders for constructing words (variable length strings)
         'beside whitespace, so you will still have words and whitespaces
@@ -59,12 +59,12 @@ Public Class FormMain
 
         'iterate through each character of the input text
         'it tries to find whole words and build it if whole words are found.
-        For i = 0 To encodedBytes.Length - 1 Step 1
-            ' Percent of bytes processed, e.g. 5 bytes with i = 2 gives 100 * 2 / 4 = 50. The
-            ' divisor is at least 1 only because empty input exits before the loop.
-            ToolStripProgressBar1.Value = CInt(100 * i / (encodedBytes.Length - 1))
-            'get/cast the current character
-            c = ChrW(encodedBytes(i))
+        For i = 0 To inputChars.Length - 1 Step 1
+            ' Percent of characters processed, e.g. 5 characters with i = 2 gives 100 * 2 / 4 = 50.
+            ' The divisor is at least 1 only because empty input exits before the loop.
+            ToolStripProgressBar1.Value = CInt(100 * i / (inputChars.Length - 1))
+            'get the current character
+            c = inputChars(i)
 
             If Char.IsLetter(c) Then
                 theWord.Append(c)
@@ -151,7 +151,8 @@ Public Class FormMain
         Dim egggg As Char()
         Dim egggg2 As String
 
-        Dim xx As New Random
+        ' Static, so that words scrambled within one clock tick do not share a seed.
+        Static xx As New Random
         ' The conversion gives a new array, so the swaps never touch the caller's string.
         egggg = CType(egg, Char())
         For y As Integer = 0 To egggg.Length - 1

@@ -75,8 +75,8 @@ Public Class FormMainTests
 
     <Fact>
     Public Sub MirrorReversesEveryWord()
-        Assert.Equal("A gip, 42 nexo" & ControlChars.NewLine & "pu! ",
-                     ScrambleWith(form.mirrorWords, "A pig, 42 oxen" & ControlChars.NewLine & "up!"))
+        Assert.Equal("A gip, 42 nexo" & ControlChars.NewLine & "pu! éfac ",
+                     ScrambleWith(form.mirrorWords, "A pig, 42 oxen" & ControlChars.NewLine & "up! café"))
     End Sub
 
     <Fact>
