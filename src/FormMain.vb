@@ -146,25 +146,23 @@ Public Class FormMain
     ''' Swaps every position with a random one, so the result is a permutation of the input and may
     ''' equal it. Empty and one-character strings come back unchanged.
     ''' </summary>
-    Private Function scramble(ByVal egg As String) As String
+    Private Function scramble(ByVal word As String) As String
         'scramble function
-        Dim egggg As Char()
-        Dim egggg2 As String
+        Dim letters As Char()
 
         ' Static, so that words scrambled within one clock tick do not share a seed.
-        Static xx As New Random
+        Static generator As New Random
         ' The conversion gives a new array, so the swaps never touch the caller's string.
-        egggg = CType(egg, Char())
-        For y As Integer = 0 To egggg.Length - 1
+        letters = CType(word, Char())
+        For y As Integer = 0 To letters.Length - 1
             Dim x As Integer
             ' Random.Next() is never negative, so x stays in 0 to Length - 1.
-            x = xx.Next() Mod egggg.Length
-            Dim temp As Char = egggg(y)
-            egggg(y) = egggg(x)
-            egggg(x) = temp
+            x = generator.Next() Mod letters.Length
+            Dim temp As Char = letters(y)
+            letters(y) = letters(x)
+            letters(x) = temp
         Next
-        egggg2 = New String(egggg)
-        Return egggg2
+        Return New String(letters)
     End Function
 
     ''' <summary>
